@@ -1,0 +1,4 @@
+Partial Public Class SettingsForm
+    Inherits System.Windows.Forms.Form
+
+End Class
