@@ -7,7 +7,7 @@ Partial Public Class SettingsForm
     ''' the window is first shown. The first read of My.Settings loads the user's saved values; an
     ''' option that was never saved yields the default defined for it in the project settings.
     ''' </summary>
-    Private Sub SettingsForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SettingsForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Dropdowns are restored by Text rather than by index, so a saved value selects an item
         ' only when it matches that item's text. Rewording an item separates it from values
         ' already saved.
