@@ -18,8 +18,8 @@ Public Class MainFormTests
     Private Shared Function Started(ByVal standIn As String) As String
         Dim record As String = IO.Path.Combine(Application.StartupPath, standIn & ".log")
         For tries = 1 To 100
-            If IO.File.Exists(record) Then Return IO.File.ReadAllText(record).Trim()
             Threading.Thread.Sleep(100)
+            If IO.File.Exists(record) Then Return IO.File.ReadAllText(record).Trim()
         Next
         Return Nothing
     End Function
