@@ -2,7 +2,7 @@ Public Class MainForm
     Private Sub UpdateBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateBtn.Click
         Try
             ' On failure this window stays open, unlike the game buttons.
-            Shell(Application.StartupPath & "\Launcher\APBLauncher.exe", AppWinStyle.MinimizedFocus)
+            Shell("""" & Application.StartupPath & "\Launcher\APBLauncher.exe""", AppWinStyle.MinimizedFocus)
         Catch ex As Exception
             MsgBox(ex.Message, vbCritical)
         End Try
@@ -20,7 +20,7 @@ Public Class MainForm
         If NoMovies.Checked Then
             Try
                 ' 1033 is the Windows locale ID for English (United States).
-                Shell(Application.StartupPath & "\Binaries\APB.exe -language=1033 -nomoviestartup", AppWinStyle.MinimizedFocus)
+                Shell("""" & Application.StartupPath & "\Binaries\APB.exe"" -language=1033 -nomoviestartup", AppWinStyle.MinimizedFocus)
                 Me.Close()
             Catch ex As Exception
                 MsgBox(ex.Message, vbCritical)
@@ -28,7 +28,7 @@ Public Class MainForm
             End Try
         Else
             Try
-                Shell(Application.StartupPath & "\Binaries\APB.exe -language=1033 ", AppWinStyle.MinimizedFocus)
+                Shell("""" & Application.StartupPath & "\Binaries\APB.exe"" -language=1033 ", AppWinStyle.MinimizedFocus)
                 Me.Close()
             Catch ex As Exception
                 MsgBox(ex.Message, vbCritical)

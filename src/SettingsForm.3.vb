@@ -10,7 +10,9 @@ Partial Public Class SettingsForm
     Private Sub SettingsForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Dropdowns are restored by Text rather than by index, so a saved value selects an item
         ' only when it matches that item's text. Rewording an item separates it from values
-        ' already saved.
+        ' already saved. Resolution's default matches no item, so a pick left from a cancelled
+        ' visit is cleared first.
+        ResolutionSelector.SelectedIndex = -1
         ResolutionSelector.Text = My.Settings.ResolutionSetting
         ' Setting Checked or Text raises that control's change event whenever the new value
         ' differs from the current one. Any handler on these controls therefore runs during this

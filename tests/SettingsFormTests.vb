@@ -85,4 +85,13 @@ Public Class SettingsFormTests
         Assert.Equal("1280x720", shown.ResolutionSelector.Text)
         Assert.Equal("40", shown.ShadowFadeDistanceBox.Text)
     End Sub
+
+    <Fact>
+    Public Sub CancelDropsAResolutionPickedWhenNoneIsSaved()
+        Dialog(Sub(open)
+                   Change(open)
+                   open.CancelBtn.PerformClick()
+               End Sub)
+        Assert.Equal("", Dialog(Sub(open) Return).ResolutionSelector.Text)
+    End Sub
 End Class
