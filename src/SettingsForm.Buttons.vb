@@ -67,7 +67,7 @@ Partial Public Class SettingsForm
         My.Settings.ParticleLODBiasSetting = ParticleLODBiasSelector.Text
         My.Settings.ShadowQualityBiasSetting = ShadowQualityBiasSelector.Text
         My.Settings.ShadowFadeDistanceSetting = ShadowFadeDistanceBox.Text
-        My.Settings.MaxDynamicShadowsSetting = DynamicShadowsBox.Text
+        My.Settings.MaxDynamicShadowsSetting = MaxDynamicShadowsBox.Text
         My.Settings.SunRenderQualitySetting = SunRenderQualitySelector.Text
         My.Settings.ParticleSpaceAreaSeting = ParticleSpaceAreaSelector.Text
         My.Settings.FoliageDrawRadiusSetting = FoliageDrawRadiusSelector.Text

@@ -231,7 +231,7 @@ Partial Class SettingsForm
         Me.Label69 = New System.Windows.Forms.Label
         Me.SunRenderQualitySelector = New System.Windows.Forms.ComboBox
         Me.Label68 = New System.Windows.Forms.Label
-        Me.DynamicShadowsBox = New System.Windows.Forms.TextBox
+        Me.MaxDynamicShadowsBox = New System.Windows.Forms.TextBox
         Me.Label67 = New System.Windows.Forms.Label
         Me.ShadowFadeDistanceBox = New System.Windows.Forms.TextBox
         Me.Label66 = New System.Windows.Forms.Label
@@ -2143,7 +2143,7 @@ Partial Class SettingsForm
         Me.GroupBox3.Controls.Add(Me.Label69)
         Me.GroupBox3.Controls.Add(Me.SunRenderQualitySelector)
         Me.GroupBox3.Controls.Add(Me.Label68)
-        Me.GroupBox3.Controls.Add(Me.DynamicShadowsBox)
+        Me.GroupBox3.Controls.Add(Me.MaxDynamicShadowsBox)
         Me.GroupBox3.Controls.Add(Me.Label67)
         Me.GroupBox3.Controls.Add(Me.ShadowFadeDistanceBox)
         Me.GroupBox3.Controls.Add(Me.Label66)
@@ -2703,13 +2703,13 @@ Partial Class SettingsForm
         Me.Label68.TabIndex = 52
         Me.Label68.Text = "Sun Render Quality"
         '
-        'DynamicShadowsBox
+        'MaxDynamicShadowsBox
         '
-        Me.DynamicShadowsBox.Location = New System.Drawing.Point(491, 45)
-        Me.DynamicShadowsBox.MaxLength = 2
-        Me.DynamicShadowsBox.Name = "DynamicShadowsBox"
-        Me.DynamicShadowsBox.Size = New System.Drawing.Size(121, 20)
-        Me.DynamicShadowsBox.TabIndex = 51
+        Me.MaxDynamicShadowsBox.Location = New System.Drawing.Point(491, 45)
+        Me.MaxDynamicShadowsBox.MaxLength = 2
+        Me.MaxDynamicShadowsBox.Name = "MaxDynamicShadowsBox"
+        Me.MaxDynamicShadowsBox.Size = New System.Drawing.Size(121, 20)
+        Me.MaxDynamicShadowsBox.TabIndex = 51
         '
         'Label67
         '

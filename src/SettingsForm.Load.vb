@@ -82,7 +82,7 @@ Partial Public Class SettingsForm
         ' Text boxes get the saved value with no range or number check here, so the box shows
         ' whatever was stored, including an empty or non-numeric value.
         ShadowFadeDistanceBox.Text = My.Settings.ShadowFadeDistanceSetting
-        DynamicShadowsBox.Text = My.Settings.MaxDynamicShadowsSetting
+        MaxDynamicShadowsBox.Text = My.Settings.MaxDynamicShadowsSetting
         SunRenderQualitySelector.Text = My.Settings.SunRenderQualitySetting
         ParticleSpaceAreaSelector.Text = My.Settings.ParticleSpaceAreaSeting
         FoliageDrawRadiusSelector.Text = My.Settings.FoliageDrawRadiusSetting

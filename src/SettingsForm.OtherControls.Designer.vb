@@ -10,7 +10,7 @@ Partial Class SettingsForm
     Friend WithEvents Label65 As System.Windows.Forms.Label
     Friend WithEvents ShadowFadeDistanceBox As System.Windows.Forms.TextBox
     Friend WithEvents Label66 As System.Windows.Forms.Label
-    Friend WithEvents DynamicShadowsBox As System.Windows.Forms.TextBox
+    Friend WithEvents MaxDynamicShadowsBox As System.Windows.Forms.TextBox
     Friend WithEvents Label67 As System.Windows.Forms.Label
     Friend WithEvents SunRenderQualitySelector As System.Windows.Forms.ComboBox
     Friend WithEvents Label68 As System.Windows.Forms.Label
