@@ -27,10 +27,6 @@ Partial Public Class SettingsForm
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    ''' <summary>
-    ''' This selector keeps its name as declared. Any code that reads it depends on that name, in
-    ''' the same way as the other selectors.
-    ''' </summary>
     Friend WithEvents UnknownSelector As System.Windows.Forms.ComboBox
     Friend WithEvents Label36 As System.Windows.Forms.Label
     Friend WithEvents Label37 As System.Windows.Forms.Label
